@@ -25,7 +25,7 @@ L0:
         Gui.ColorBox.Text = RGB2PawnColor(boxsbRed.Value, boxsbGreen.Value, boxsbBlue.Value)
     End Sub
 
-    Private Sub Colorpicker_Load_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Boxpicker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Matches the sliders' starting values of zero, so the main window's field agrees with the
         ' preview.
         Gui.ColorBox.Text = "0x000000FF"
